@@ -1,4 +1,4 @@
-Imports Eldadex_Common.Settings
+Imports Consus_Common.Settings
 
 ''' <summary>
 ''' Menu of site-specific tools. Each handler builds its form, passes it through
@@ -51,8 +51,8 @@ Public Class frmBespoke_Staples
                 oNewFrm.BringToFront()
             Else
                 oNewFrm.ShowDialog(frmMainMenu, frmMainMenu.CurrentUser)
+                oNewFrm.Dispose()
             End If
-            oNewFrm.Dispose()
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Eldadex.frmBespoke_Staples.cmdManualStockReport_Click", MessageBoxButtons.OK, MessageBoxIcon.Error)

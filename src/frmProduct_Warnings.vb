@@ -1,5 +1,5 @@
 Imports Common_Tasks
-Imports Eldadex_Common
+Imports Consus_Common
 Imports System.Data.SqlClient
 Public Class frmProduct_Warnings
     Protected dvStock As DataView
@@ -75,10 +75,9 @@ Public Class frmProduct_Warnings
 
                         _OldDays = dr("Old Stock Days")
                         _Date = dr("Created Date")
-                        ' The "Old Stock Days" value is added as hours, not days. For example, a
-                        ' pallet created at 08:00 with a value of 24 is flagged from 08:00 the
-                        ' next day.
-                        If _Date.AddHours(_OldDays) <= Now Then
+                        ' The "Old Stock Days" value is added as days. For example, a pallet
+                        ' created at 08:00 with a value of 3 is flagged from 08:00 three days later.
+                        If _Date.AddDays(_OldDays) <= Now Then
                             _Image = My.Resources.delete_cross
                         Else
                             _Image = My.Resources.GreenTick
@@ -91,7 +90,7 @@ Public Class frmProduct_Warnings
 
                         _OldDays = dr("Old Stock Days")
                         _Date = dr("Received Date")
-                        If _Date.AddHours(_OldDays) <= Now Then
+                        If _Date.AddDays(_OldDays) <= Now Then
                             _Image = My.Resources.delete_cross
                         Else
                             _Image = My.Resources.GreenTick

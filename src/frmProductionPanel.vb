@@ -1,7 +1,6 @@
 Imports Common_Tasks.Controls
 Imports Interfaces
-Imports Eldadex_Common
-Imports Eldadex_Common_Portable
+Imports Consus_Common
 
 Public Class frmProductionPanel
     ''' <summary>
@@ -203,7 +202,7 @@ Public Class frmProductionPanel
 
             Dim frm As New Reporting.frmConsignment_Waste
             frm = DirectCast(Defaults.FormDefaults(frm), Reporting.frmConsignment_Waste)
-            If Settings.Setting("", False).ToUpper = "FALSE" Then
+            If Settings.Setting("RunFormsInDialog", False).ToUpper = "FALSE" Then
                 frm.Show(frmMainMenu.CurrentUser, frmMainMenu)
                 frm.BringToFront()
             Else

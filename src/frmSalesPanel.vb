@@ -1,7 +1,7 @@
 Imports System.Windows.Forms
 Imports Common_Tasks
 Imports Common_Tasks.Controls
-Imports Eldadex_Common
+Imports Consus_Common
 
 ''' <summary>
 ''' Sales menu panel. It shows order count tiles at the top and buttons that open the sales,

@@ -32,7 +32,7 @@ Public Class frmSupplier_Accreditation_Warnings
 
             Dim DateLimit = Now().AddDays(GracePeriod)
 
-            If Not dvSuppliers Is Nothing Then
+            If dvSuppliers Is Nothing Then
                 dvSuppliers = New DataView(Consus_Common.Accreditation.List(Nothing, GracePeriod))
                 If dvSuppliers.Table.Rows.Count < 1 Then
                     Me.DialogResult = DialogResult.OK

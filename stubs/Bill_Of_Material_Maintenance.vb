@@ -1,0 +1,10 @@
+' Stand-in for Bill_Of_Material_Maintenance, a program of the suite that is not in this repository: each form only shows a
+' window that names the program and the user it was handed (see Suite_Program).
+
+Namespace Global.Bill_Of_Material_Maintenance
+
+    Public Class frmBillOfMaterials
+        Inherits Global.Eldadex.Suite_Program
+    End Class
+
+End Namespace

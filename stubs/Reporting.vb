@@ -1,0 +1,58 @@
+' Stand-in for Reporting, a program of the suite that is not in this repository: each form only shows a
+' window that names the program and the user it was handed (see Suite_Program).
+
+Namespace Global.Reporting
+
+    Public Class frmConsignment_Waste
+        Inherits Global.Eldadex.Suite_Program
+
+        Public Overloads Sub Show(CurrentUser As Consus_Common.User, Owner As Form)
+            Open(Owner, CurrentUser, False)
+        End Sub
+
+        Public Overloads Function ShowDialog(CurrentUser As Consus_Common.User, Owner As Form) As DialogResult
+            Return Open(Owner, CurrentUser, True)
+        End Function
+    End Class
+
+    Public Class frmConsignments
+        Inherits Global.Eldadex.Suite_Program
+    End Class
+
+    Public Class frmDespatch_Depot
+        Inherits Global.Eldadex.Suite_Program
+    End Class
+
+    Public Class frmDespatch_Field_Source
+        Inherits Global.Eldadex.Suite_Program
+    End Class
+
+    Public Class frmDespatch_Source
+        Inherits Global.Eldadex.Suite_Program
+    End Class
+
+    Public Class frmGrading
+        Inherits Global.Eldadex.Suite_Program
+    End Class
+
+    Public Class frmPackaging_Waste
+        Inherits Global.Eldadex.Suite_Program
+    End Class
+
+    Public Class frmProduction
+        Inherits Global.Eldadex.Suite_Program
+    End Class
+
+    Public Class frmProductionYield
+        Inherits Global.Eldadex.Suite_Program
+    End Class
+
+    Public Class frmPurchases
+        Inherits Global.Eldadex.Suite_Program
+    End Class
+
+    Public Class frmSales
+        Inherits Global.Eldadex.Suite_Program
+    End Class
+
+End Namespace

@@ -1,0 +1,10 @@
+' Stand-in for Vehicle_Maintenance, a program of the suite that is not in this repository: each form only shows a
+' window that names the program and the user it was handed (see Suite_Program).
+
+Namespace Global.Vehicle_Maintenance
+
+    Public Class frmVehicles
+        Inherits Global.Eldadex.Suite_Program
+    End Class
+
+End Namespace
