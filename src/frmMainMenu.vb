@@ -27,14 +27,14 @@ Public Class frmMainMenu
 
     ''' <summary>Once the window shows, the dashboard is loaded and the warnings are shown one after another.</summary>
     Private Sub frmMainMenu_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
+        ' Mono raises Shown even when Load has closed the window for want of a user.
+        If CurrentUser Is Nothing Then Exit Sub
         Try
             Dashboard.LoadDashboardData()
 
             ' The product and facility warnings close themselves when they have nothing to show.
-            Dim frmProductWarnings As New frmProduct_Warnings
-            frmProductWarnings.ShowDialog(Me)
-            Dim frmFacilityWarnings As New frmFacility_Warnings
-            frmFacilityWarnings.ShowDialog(Me)
+            ShowDialogOf(New frmProduct_Warnings)
+            ShowDialogOf(New frmFacility_Warnings)
             Dim frmSupplierWarnings As New frmSupplier_Accreditation_Warnings
             frmSupplierWarnings.ShowDialog(CurrentUser)
         Catch ex As Exception
@@ -82,14 +82,31 @@ Public Class frmMainMenu
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Shows the form owned by this window and waits until it is gone, with this window disabled
+    ''' meanwhile, as ShowDialog would. The warning forms and About dispose themselves on closing,
+    ''' even while they load, which Mono's ShowDialog does not survive.
+    ''' </summary>
+    Protected Sub ShowDialogOf(Dialog As Form)
+        Dialog.Show(Me)
+        Me.Enabled = False
+        Try
+            Do While Not Dialog.IsDisposed AndAlso Dialog.Visible
+                Application.DoEvents()
+                Threading.Thread.Sleep(10)
+            Loop
+        Finally
+            Me.Enabled = True
+        End Try
+    End Sub
+
     Private Sub lblUser_Click(sender As Object, e As EventArgs) Handles lblUser.Click
         pnlUserDropDown.Visible = Not pnlUserDropDown.Visible
     End Sub
 
     Private Sub lnkAbout_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles lnkAbout.LinkClicked
         pnlUserDropDown.Visible = False
-        Dim frm As New frmAbout
-        frm.ShowDialog(Me)
+        ShowDialogOf(New frmAbout)
     End Sub
 
     Private Sub lnkDashboard_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles lnkDashboard.LinkClicked

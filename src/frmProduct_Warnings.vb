@@ -49,14 +49,14 @@ Public Class frmProduct_Warnings
         Try
 
             dvStock = New DataView(Stock.List(True, True, "PALLET", Date.MinValue, Nothing, Nothing, Nothing, False, Nothing, Nothing, Nothing, Nothing))
+            ' The column is added before binding, so the grid generates it (Mono's grid adds no
+            ' column for one that appears after binding). AddFormatColumns does not style it.
+            dvStock.Table.Columns.Add("imgStockOldDays", GetType(Bitmap))
             dgStock.DataSource = dvStock
 
 
             AddFormatColumns()
 
-            ' The column is added after binding, so the grid generates it. AddFormatColumns has
-            ' already run and does not style it.
-            dvStock.Table.Columns.Add("imgStockOldDays", GetType(Bitmap))
             ' The Age image takes the place of the "Old Stock Days" column, which is hidden
             ' afterwards.
             dgStock.Columns("imgStockOldDays").DisplayIndex = dgStock.Columns("Old Stock Days").DisplayIndex

@@ -90,6 +90,9 @@ Public Class frmSupplier_Accreditation_Warnings
 
     Private Sub dgvCellsFormating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles dgvSupplierAccreditations.CellFormatting
         Try
+            ' Mono formats cells while it is still generating the bound columns, and State comes
+            ' last; rows are coloured once it exists.
+            If dgvSupplierAccreditations.Columns("State") Is Nothing Then Exit Sub
             If dgvSupplierAccreditations.Rows(e.RowIndex).Cells("State").Value.ToString = "0" Then
                 e.CellStyle.BackColor = Color.Orange
             ElseIf dgvSupplierAccreditations.Rows(e.RowIndex).Cells("State").Value.ToString = "1" Then

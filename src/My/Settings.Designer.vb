@@ -18,7 +18,6 @@ Namespace My
 
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
-         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),
          Global.System.Configuration.DefaultSettingValueAttribute("Host=127.0.0.1;Port=5432;Database=eldadex;Username=postgres")>
         Public ReadOnly Property ConnectionString() As String
             Get
