@@ -230,7 +230,6 @@ Partial Class frmMainMenu
         Me.Controls.Add(Me.pnlNavigation)
         Me.Controls.Add(Me.pnlHeader)
         Me.Name = "frmMainMenu"
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Eldadex"
         Me.pnlHeader.ResumeLayout(False)
         Me.pnlHeader.PerformLayout()
