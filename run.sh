@@ -45,7 +45,7 @@ case "${1:-}" in
     out=tests/bin/Debug/net48
     point_at "$port" "$out/Eldadex.Tests.dll.config"
     runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
-    (cd "$out" && xvfb-run -a mono "$runner" Eldadex.Tests.dll -parallel none -noappdomain)
+    (cd "$out" && xvfb-run -a mono "$runner" Eldadex.Tests.dll -parallel none)
     ;;
   start)
     dotnet build src/Eldadex.vbproj -v q -nologo
