@@ -44,7 +44,35 @@ Public Module Helpers
         Sql("TRUNCATE users, settings, log, suppliers, supplier_accreditations, products, consignments, production_orders, sales_order_headers, pallets, facility_checks")
         Sql("INSERT INTO users (username, name) VALUES (@p0, 'Test User')", Environment.UserName)
         MainMenu.CurrentUser = User.Active(Environment.UserName)
+        ' Tiles live as long as the program; a test's main window takes them with it when closed.
+        Global.Eldadex.Dashboard.lstDashboardItems.Clear()
     End Sub
+
+    ''' <summary>Shows the main window as the start does, and lets it finish its start-up.</summary>
+    Public Function StartMainMenu() As Eldadex.frmMainMenu
+        Dim Main = MainMenu
+        Main.Show()
+        Application.DoEvents()
+        Return Main
+    End Function
+
+    ''' <summary>Raises a control's Click, or a link label's LinkClicked, as a mouse click does.</summary>
+    Public Sub ClickOn(Target As Control)
+        If TypeOf Target Is Button Then
+            DirectCast(Target, Button).PerformClick()
+        ElseIf TypeOf Target Is LinkLabel Then
+            Dim Link = DirectCast(Target, LinkLabel)
+            GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
+                Invoke(Link, {New LinkLabelLinkClickedEventArgs(Link.Links(0))})
+        Else
+            GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Target, {EventArgs.Empty})
+        End If
+    End Sub
+
+    ''' <summary>The control of that name anywhere on the form.</summary>
+    Public Function Find(Of T As Control)(Parent As Control, Name As String) As T
+        Return DirectCast(Parent.Controls.Find(Name, True).Single, T)
+    End Function
 
     ''' <summary>Runs a statement with the values as @p0, @p1 and so on, and returns the first value it gives.</summary>
     Public Function Sql(Statement As String, ParamArray Values() As Object) As Object
@@ -61,16 +89,17 @@ Public Module Helpers
     End Sub
 
     ''' <summary>
-    ''' Runs the step and returns the windows it opened. Each dialog is noted and then answered (by
-    ''' default closed) as it shows; the windows left open afterwards are noted and closed.
+    ''' Runs the step and returns the windows it opened. Each is noted and then answered (by default
+    ''' closed) as soon as it shows, so that a step that waits for a window to close goes on.
     ''' </summary>
-    Public Function WindowsOpenedBy([Step] As Action, Optional Answer As Action(Of Form) = Nothing) As List(Of Window)
+    Public Function WindowsOpenedBy([Step] As Action, Optional Answer As Action(Of Form) = Nothing, Optional Keep As Form = Nothing) As List(Of Window)
         Dim Before = Application.OpenForms.Cast(Of Form).ToList
+        If Keep IsNot Nothing Then Before.Add(Keep)
         Dim Found As New List(Of Window)
         Dim Watch As New Timer With {.Interval = 50}
         AddHandler Watch.Tick, Sub()
                                    For Each f In Application.OpenForms.Cast(Of Form).ToList
-                                       If f.Modal AndAlso f.Visible AndAlso Not Before.Contains(f) AndAlso Not Found.Any(Function(w) w.Form Is f) Then
+                                       If f.Visible AndAlso Not Before.Contains(f) AndAlso Not Found.Any(Function(w) w.Form Is f) Then
                                            Found.Add(New Window(f))
                                            If Answer Is Nothing Then f.Close() Else Answer(f)
                                        End If
@@ -84,7 +113,7 @@ Public Module Helpers
             Watch.Stop()
         End Try
         For Each f In Application.OpenForms.Cast(Of Form).ToList
-            If Not Before.Contains(f) AndAlso Not Found.Any(Function(w) w.Form Is f) Then
+            If f.Visible AndAlso Not Before.Contains(f) AndAlso Not Found.Any(Function(w) w.Form Is f) Then
                 Found.Add(New Window(f))
                 f.Close()
             End If
