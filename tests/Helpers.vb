@@ -69,6 +69,11 @@ Public Module Helpers
         End If
     End Sub
 
+    ''' <summary>Raises a control's KeyUp, as releasing the key does.</summary>
+    Public Sub KeyUpOn(Target As Control, KeyData As Keys)
+        GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Target, {New KeyEventArgs(KeyData)})
+    End Sub
+
     ''' <summary>The control of that name anywhere on the form.</summary>
     Public Function Find(Of T As Control)(Parent As Control, Name As String) As T
         Return DirectCast(Parent.Controls.Find(Name, True).Single, T)
