@@ -5,14 +5,6 @@ Namespace Global.Product_Label_Check
 
     Public Class frmProduct_Label_Check
         Inherits Global.Eldadex.Suite_Program
-
-        Public Overloads Sub Show(CurrentUser As Consus_Common.User, Owner As Form)
-            Open(Owner, CurrentUser, False)
-        End Sub
-
-        Public Overloads Function ShowDialog(CurrentUser As Consus_Common.User, Owner As Form) As DialogResult
-            Return Open(Owner, CurrentUser, True)
-        End Function
     End Class
 
 End Namespace

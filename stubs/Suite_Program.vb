@@ -34,4 +34,12 @@ Public Class Suite_Program
     Public Overloads Function ShowDialog(Owner As IWin32Window, CurrentUser As Consus_Common.User) As DialogResult
         Return Open(Owner, CurrentUser, True)
     End Function
+
+    Public Overloads Sub Show(CurrentUser As Consus_Common.User, Owner As Form)
+        Open(Owner, CurrentUser, False)
+    End Sub
+
+    Public Overloads Function ShowDialog(CurrentUser As Consus_Common.User, Owner As Form) As DialogResult
+        Return Open(Owner, CurrentUser, True)
+    End Function
 End Class
