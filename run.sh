@@ -44,7 +44,8 @@ case "${1:-}" in
     database "$dir/data" "$port"
     out=tests/bin/Debug/net48
     point_at "$port" "$out/Eldadex.Tests.dll.config"
-    runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
+    packages=$(dotnet nuget locals global-packages --list | sed 's/^global-packages: //')
+    runner="$packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
     (cd "$out" && xvfb-run -a mono "$runner" Eldadex.Tests.dll -parallel none)
     ;;
   start)
