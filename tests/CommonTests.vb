@@ -71,6 +71,22 @@ Public Class CommonTests
     End Sub
 
     <Fact>
+    Public Sub ChangeLogShipsBesideTheProgramAndTheLinkDoesNothingWhereThereIsNone()
+        Dim ProgramFolder = AppDomain.CurrentDomain.BaseDirectory
+        Assert.True(IO.File.Exists(IO.Path.Combine(ProgramFolder, "ChangeLog.txt")))
+        Dim WorkingFolder = Environment.CurrentDirectory
+        Environment.CurrentDirectory = IO.Path.GetTempPath()
+        Try
+            Using frm As New frmAbout
+                frm.Show()
+                Assert.Empty(WindowsOpenedBy(Sub() ClickOn(frm.lblChangeLog)))
+            End Using
+        Finally
+            Environment.CurrentDirectory = WorkingFolder
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub AHandlersErrorIsShownAndLoggedWithTheUser()
         Sql("ALTER TABLE supplier_accreditations RENAME TO supplier_accreditations_away")
         Try
