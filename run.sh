@@ -1,15 +1,17 @@
 #!/usr/bin/env bash
 # ./run.sh test   builds the program and the tests, and runs the tests against a throwaway PostgreSQL
 # ./run.sh start  builds the program and starts it against the PostgreSQL on 127.0.0.1:${PGPORT:-5432},
-#                 bringing one up in .pgdata/ with the schema loaded when none is running there
+#                 bringing one up with the schema loaded when none is running there: in .pgdata/, or
+#                 in /var/lib/postgresql/eldadex as root, since the postgres user may not enter root's folders
 set -euo pipefail
 cd "$(dirname "$0")"
 PGBIN=$(ls -d /usr/lib/postgresql/*/bin | sort -V | tail -n 1)
 export MONO_IOMAP=all
 
-# Runs a PostgreSQL command as the postgres user when this is root, since postgres refuses root.
+# Runs a PostgreSQL command as the postgres user when this is root, since postgres refuses root;
+# from /, as the postgres user may not enter the current folder.
 as_postgres() {
-  if [ "$(id -u)" = 0 ]; then runuser -u postgres -- "$@"; else "$@"; fi
+  if [ "$(id -u)" = 0 ]; then (cd / && runuser -u postgres -- "$@"); else "$@"; fi
 }
 
 # database DIR PORT: a server on 127.0.0.1:PORT (started from DIR when none answers there) that
@@ -51,7 +53,8 @@ case "${1:-}" in
   start)
     dotnet build src/Eldadex.vbproj -v q -nologo
     port=${PGPORT:-5432}
-    database "$PWD/.pgdata" "$port"
+    if [ "$(id -u)" = 0 ]; then data=/var/lib/postgresql/eldadex; else data=$PWD/.pgdata; fi
+    database "$data" "$port"
     point_at "$port" src/bin/Debug/net48/Eldadex.exe.config
     cd src/bin/Debug/net48 && mono Eldadex.exe
     ;;
