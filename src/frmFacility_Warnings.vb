@@ -31,9 +31,8 @@ Public Class frmFacility_Warnings
 
             LoadWarnings()
 
-            ' If LoadWarnings failed on this first load, dvFacility is still Nothing, so this line
-            ' throws and the catch below shows a second message.
-            If dvFacility.Table.Rows.Count = 0 Then
+            ' If LoadWarnings failed, dvFacility is still Nothing and there is nothing to show.
+            If dvFacility Is Nothing OrElse dvFacility.Table.Rows.Count = 0 Then
                 ' Closing during Load means the window never appears when there are no warnings;
                 ' FormClosed then disposes it.
                 Me.Close()

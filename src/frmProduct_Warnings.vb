@@ -18,11 +18,11 @@ Public Class frmProduct_Warnings
             Dim HasWarnings As Boolean = False
 
             Dim HasQaWarnings As Boolean = False
-            If dvQAWarnings.Table.Rows.Count > 0 Then
+            If dvQAWarnings IsNot Nothing AndAlso dvQAWarnings.Table.Rows.Count > 0 Then
                 HasQaWarnings = True
             End If
 
-            If dvStock.Table.Rows.Count > 0 Then
+            If dvStock IsNot Nothing AndAlso dvStock.Table.Rows.Count > 0 Then
                 HasWarnings = True
             End If
 

@@ -100,8 +100,8 @@ Public Class frmProductionPanel
                 frm.BringToFront()
             Else
                 frm.ShowDialog(Me, frmMainMenu.CurrentUser, Production_Touchscreen.frmOrders.SourceProgram.MainProgram)
+                frm.Dispose()
             End If
-            frm.Dispose()
             frm = Nothing
             GC.Collect()
         Catch ex As Exception

@@ -217,6 +217,7 @@ Public Class frmPurchasePanel
             Dim frmNew As New Consignments.frmConsignment_Price_Schedule_Overview
             ' This form is not passed through FormDefaults and always opens as a dialog.
             frmNew.ShowDialog(frmMainMenu.CurrentUser)
+            frmNew.Dispose()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Consus.frmPurchasePanel.btnConsignment_Price_Schedule_Click", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
