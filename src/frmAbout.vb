@@ -2,7 +2,6 @@ Imports System.Text
 Imports Consus_Common
 
 Public Class frmAbout
-    Protected trdLoading As New Threading.Thread(AddressOf LoadDetails)
     Protected ApplicationVersion As String
     Protected CurrentUser As String
     Protected DatabaseVersion As String

@@ -68,7 +68,7 @@ Public Class frmFacility_Warnings
         Try
             ' Cutoff is one millisecond before today's midnight; at any time today it is yesterday
             ' 23:59:59.999.
-            dvFacility = New DataView(QA_Facility_Warning.List(Now.Date.AddDays(0).AddMilliseconds(-1)))
+            dvFacility = New DataView(QA_Facility_Warning.List(Now.Date.AddMilliseconds(-1)))
             dgFacility.DataSource = dvFacility
 
         Catch ex As Exception

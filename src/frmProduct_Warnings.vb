@@ -130,8 +130,7 @@ Public Class frmProduct_Warnings
 
     Protected Sub LoadQAWarnings()
         Try
-            Dim SettingHours As Boolean = Settings.Setting("QA_Age_IsHours", False)
-            QAHours = SettingHours
+            QAHours = Settings.Setting("QA_Age_IsHours", False)
 
             dvQAWarnings = New DataView(Stock.List(True, True, "PALLET", Date.MinValue, Nothing, Nothing, Nothing, False, Nothing, Nothing, Nothing, Nothing))
 

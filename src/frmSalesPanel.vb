@@ -326,7 +326,7 @@ Public Class frmSalesPanel
 
             ' This check runs after FormDefaults, so that call has already happened when access is
             ' refused. Only the text "true", in any case, lets the screen open.
-            If Not IIf(Settings.Setting("PositiveReleaseBeforeFirstPalletLoaded", False).ToUpper = "TRUE", True, False) Then
+            If Settings.Setting("PositiveReleaseBeforeFirstPalletLoaded", False).ToUpper <> "TRUE" Then
                 MessageBox.Show("The setting positive release before first pallet is loaded is set to false, so this program cannot be accessed", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
             End If

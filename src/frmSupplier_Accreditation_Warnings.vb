@@ -30,8 +30,6 @@ Public Class frmSupplier_Accreditation_Warnings
                 GracePeriod = 0
             End If
 
-            Dim DateLimit = Now().AddDays(GracePeriod)
-
             If dvSuppliers Is Nothing Then
                 dvSuppliers = New DataView(Consus_Common.Accreditation.List(Nothing, GracePeriod))
                 If dvSuppliers.Table.Rows.Count < 1 Then
